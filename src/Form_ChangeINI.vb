@@ -1,0 +1,17 @@
+Public Class Form_ChangeINI
+
+    Private Sub ButtonTest_Click(sender As Object, e As EventArgs) Handles ButtonTest.Click
+        Dim answer As System.Windows.Forms.DialogResult
+
+        ' Shows only the highlighted text; with nothing selected the message is empty.
+        answer = MessageBox.Show(TextBox1.SelectedText, "SQL Verbindung prüfen?", MessageBoxButtons.YesNo)
+        If answer = Windows.Forms.DialogResult.Yes Then
+        End If
+
+    End Sub
+
+    Private Sub ButtonX_Exit_Click(sender As Object, e As EventArgs) Handles ButtonX_Exit.Click
+        Me.DialogResult = Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+End Class
