@@ -168,6 +168,40 @@ Partial Public Class Form1
     End Sub
 
 
+    ''' <summary>
+    ''' Inserts the booking held in the shared fields into SQLTable over SQLConnectionstringNeu. A
+    ''' field whose SQL name is empty is left out. Returns False, after showing the error, when the
+    ''' insert fails.
+    ''' </summary>
+    Public Function InsertSqLValue_wPublic() As Boolean
+        Dim myFields() As String = {SQLFieldName_Typ, SQLFieldname_User, SQLFieldName_Date, SQLFieldname_ArtNr, SQLFieldname_ArtText, SQLFieldname_Location, SQLFieldname_Value1, SQLFieldname_VG01}
+        Dim myValues() As String = {myAktion, myUser, myDate & " " & myTime, myArtNr, myArt_TextNeu, myLagerort, myMenge, myVG01}
+        Dim myColumns As New List(Of String)
+        Dim myParams As New List(Of String)
+
+        Try
+            Using con As New SqlConnection(SQLConnectionstringNeu)
+                Using cmd As New SqlCommand()
+                    For i As Integer = 0 To myFields.Length - 1
+                        If String.IsNullOrEmpty(myFields(i)) Then Continue For
+                        myColumns.Add(myFields(i))
+                        myParams.Add("@p" & i)
+                        cmd.Parameters.AddWithValue("@p" & i, myValues(i))
+                    Next
+                    cmd.CommandText = "INSERT INTO " & SQLTable & " (" & String.Join(",", myColumns) & ") VALUES (" & String.Join(",", myParams) & ")"
+                    cmd.Connection = con
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Using
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "SQL ERROR", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+            Return False
+        End Try
+        Return True
+    End Function
+
+
 #Region "Toolstrip"
 
 #Region "Bestellung"

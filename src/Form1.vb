@@ -13,6 +13,9 @@ Partial Public Class Form1
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
         InitializeComponent()
+        ' Under Mono, BindingSource1 falls back to the whole DataSet1 once DataSet1 ends its
+        ' initialisation and forgets its member; naming Table1 again binds it as on .NET.
+        BindingSource1.DataMember = DataTable1.TableName
     End Sub
 
     'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.

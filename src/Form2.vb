@@ -92,10 +92,10 @@ Public Class Form2
         ' The timestamp is whatever the last timer tick showed, up to one second old.
         Form1.myDate = Label_Date.Text
         Form1.myTime = Label_Time.Text
-        Form1.myArt = TB_ANr.Text
+        Form1.myArtNr = TB_ANr.Text
         Form1.myLagerort = TB_Lagerort.Text
         Form1.myMenge = TB_Menge.Text
-        Form1.myLagerortNeu = TextBoxX2.Text
+        Form1.myVG01 = TextBoxX2.Text
 
         ' The grid row is only added after the append succeeded, so list and file stay in step.
         ' The inputs below are cleared even when saving failed.
@@ -106,10 +106,10 @@ Public Class Form2
             NewRowView.Item("xUser") = Form1.myUser
             NewRowView.Item("xDate") = Form1.myDate
             NewRowView.Item("xTime") = Form1.myTime
-            NewRowView.Item("xArtNr") = Form1.myArt
+            NewRowView.Item("xArtNr") = Form1.myArtNr
             NewRowView.Item("xLagerort") = Form1.myLagerort
             NewRowView.Item("xValue") = Form1.myMenge
-            NewRowView.Item("xVG01") = Form1.myLagerortNeu
+            NewRowView.Item("xVG01") = Form1.myVG01
             NewRowView.EndEdit()
         End If
         TB_ANr.Text = ""
@@ -151,14 +151,14 @@ Public Class Form2
         SW.Write(Form1.myUser & Form1.t_Delimiter)
         SW.Write(Form1.myDate & Form1.t_Delimiter)
         SW.Write(Form1.myTime & Form1.t_Delimiter)
-        SW.Write(Form1.myArt & Form1.t_Delimiter)
+        SW.Write(Form1.myArtNr & Form1.t_Delimiter)
         SW.Write(Form1.myLagerort & Form1.t_Delimiter)
         SW.Write(Form1.myMenge & Form1.t_Delimiter)
 
         If String.IsNullOrEmpty(Form1.myArt_TextNeu) Then
-            SW.WriteLine(Form1.myLagerortNeu)
+            SW.WriteLine(Form1.myVG01)
         Else
-            SW.Write(Form1.myLagerortNeu & Form1.t_Delimiter)
+            SW.Write(Form1.myVG01 & Form1.t_Delimiter)
             SW.WriteLine(Form1.myArt_TextNeu)
         End If
         SW.Close()

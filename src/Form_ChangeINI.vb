@@ -6,6 +6,14 @@ Public Class Form_ChangeINI
         ' Shows only the highlighted text; with nothing selected the message is empty.
         answer = MessageBox.Show(TextBox1.SelectedText, "SQL Verbindung prüfen?", MessageBoxButtons.YesNo)
         If answer = Windows.Forms.DialogResult.Yes Then
+            Try
+                Using con As New System.Data.SqlClient.SqlConnection(TextBox1.SelectedText)
+                    con.Open()
+                End Using
+                MessageBox.Show("OK", ButtonTest.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, ButtonTest.Text, MessageBoxButtons.OK, MessageBoxIcon.Stop)
+            End Try
         End If
 
     End Sub
