@@ -69,6 +69,9 @@ Public MustInherit Class ProgramTest
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
         For Each dlg As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not dlg.Modal OrElse Answered.Contains(dlg) Then Continue For
+            ' Mono's forms mark when Shown was raised, that is when Load is done and the form shows.
+            Dim shown As FieldInfo = GetType(Form).GetField("shown_raised", BindingFlags.Instance Or BindingFlags.NonPublic)
+            If shown IsNot Nothing AndAlso Not CBool(shown.GetValue(dlg)) Then Continue For
             Answered.Add(dlg)
             Dim message As FieldInfo = dlg.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
             Dialogs.Add(dlg.Text & ": " & If(message Is Nothing, "", CStr(message.GetValue(dlg))))
