@@ -365,8 +365,8 @@ Partial Public Class Form1
             ' bottom margin of the page, stop printing 
             ' and request to print another page.
             If nTopMargin + nHeight >= e.MarginBounds.Height + e.MarginBounds.Top Then
-                ' False marks a page that is not the last.
-                DrawFooter(e, nPageNo, False)
+                ' False marks a page that is not the last; nCount is the number of rows on it.
+                DrawFooter(e, nCount, False)
                 NewPage = True
                 nPageNo = Convert.ToInt16(nPageNo + 1)
                 ' PrintPage is called again and goes on from nRowPos, which still points at the

@@ -251,6 +251,27 @@ Namespace DevComponents.DotNetBar.Controls
 
     Public Class DataGridViewX
         Inherits DataGridView
+
+        ''' <summary>
+        ''' On .NET a column's InheritedStyle takes font and colour from the grid's DefaultCellStyle;
+        ''' Mono's leaves them empty, so the columns get them here.
+        ''' </summary>
+        Protected Overrides Sub OnDefaultCellStyleChanged(ByVal e As EventArgs)
+            MyBase.OnDefaultCellStyleChanged(e)
+            For Each column As DataGridViewColumn In Columns
+                InheritGridStyle(column)
+            Next
+        End Sub
+
+        Protected Overrides Sub OnColumnDefaultCellStyleChanged(ByVal e As DataGridViewColumnEventArgs)
+            MyBase.OnColumnDefaultCellStyleChanged(e)
+            InheritGridStyle(e.Column)
+        End Sub
+
+        Private Sub InheritGridStyle(ByVal column As DataGridViewColumn)
+            If column.DefaultCellStyle.Font Is Nothing Then column.DefaultCellStyle.Font = DefaultCellStyle.Font
+            If column.DefaultCellStyle.ForeColor.IsEmpty Then column.DefaultCellStyle.ForeColor = DefaultCellStyle.ForeColor
+        End Sub
     End Class
 
     Public Class ReflectionLabel
