@@ -33,7 +33,11 @@ Partial Public Class Form1
         pvgDialog.PrintPreviewControl.Zoom = 1
         pvgDialog.Document = Me.PrintDocument1    'Set the document to use the dialog 
         pvgDialog.WindowState = FormWindowState.Maximized
+        ' Mono's preview leaves its preview controller on the document, so a later Table Print
+        ' would print into a preview again; the document gets its own controller back.
+        Dim myPrintController As PrintController = Me.PrintDocument1.PrintController
         pvgDialog.ShowDialog()
+        Me.PrintDocument1.PrintController = myPrintController
 
     End Sub
 

@@ -252,6 +252,25 @@ Namespace DevComponents.DotNetBar.Controls
     Public Class DataGridViewX
         Inherits DataGridView
 
+        Private boundSource As BindingSource
+
+        Protected Overrides Sub OnDataSourceChanged(ByVal e As EventArgs)
+            If boundSource IsNot Nothing Then RemoveHandler boundSource.ListChanged, AddressOf SourceListChanged
+            boundSource = TryCast(DataSource, BindingSource)
+            If boundSource IsNot Nothing Then AddHandler boundSource.ListChanged, AddressOf SourceListChanged
+            MyBase.OnDataSourceChanged(e)
+        End Sub
+
+        ''' <summary>
+        ''' Mono's DataView reports a new row twice, at AddNew and at EndEdit, and Mono's grid adds a
+        ''' row each time; a grid with more rows than its list then shows the list afresh.
+        ''' </summary>
+        Private Sub SourceListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            If e.ListChangedType = ListChangedType.ItemAdded AndAlso IsHandleCreated Then
+                BeginInvoke(New MethodInvoker(Sub() If RowCount > boundSource.Count AndAlso Not AllowUserToAddRows Then boundSource.ResetBindings(False)))
+            End If
+        End Sub
+
         ''' <summary>
         ''' On .NET a column's InheritedStyle takes font and colour from the grid's DefaultCellStyle;
         ''' Mono's leaves them empty, so the columns get them here.
