@@ -87,4 +87,30 @@ Public Class DataTests
         Assert.Equal("No ArticleTable In System!", notice)
     End Sub
 
+    Private Shared Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) AllControls(c).Concat({c}))
+    End Function
+
+    <Fact>
+    Public Sub DefineArticleTableTakesTheChosenFileAndPutsTheBookingFileBesideIt()
+        Dim f As Form1 = StartForm1()
+        Dim art As String = WriteFile("art.txt", "4711;Screw M4;120;A-01")
+        f.TextBoxX_ArtFile.Text = ""
+        f.TextBoxX_BuchFile.Text = "old.xls"
+        Answers.Enqueue(DialogResult.Cancel)
+        f.ButtonItem11.PerformClick()
+        Assert.Equal("", f.TextBoxX_ArtFile.Text)
+        Assert.Equal("old.xls", f.TextBoxX_BuchFile.Text)
+
+        f.TextBoxX_ArtFile.Text = art
+        OnDialog = Function(dlg)
+                       Dim open As Button = AllControls(dlg).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open")
+                       dlg.BeginInvoke(New MethodInvoker(AddressOf open.PerformClick))
+                       Return DialogResult.None
+                   End Function
+        f.ButtonItem11.PerformClick()
+        Assert.Equal(art, f.TextBoxX_ArtFile.Text)
+        Assert.Equal(Dir & "\buchung.xls", f.TextBoxX_BuchFile.Text)
+    End Sub
+
 End Class
