@@ -131,13 +131,24 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub DebugModeTogglesOnEachClick()
+    Public Sub DebugModeTogglesOnEachClickAndIsKeptInTheUserSettings()
         Dim f As Form1 = StartForm1()
-        Dim before As Boolean = f.ButtonItem_Debug.Checked
+        Assert.False(f.ButtonItem_Debug.Checked)
         f.ButtonItem_Debug.PerformClick()
-        Assert.NotEqual(before, f.ButtonItem_Debug.Checked)
         f.ButtonItem_Debug.PerformClick()
-        Assert.Equal(before, f.ButtonItem_Debug.Checked)
+        Assert.False(f.ButtonItem_Debug.Checked)
+        f.ButtonItem_Debug.PerformClick()
+        Assert.True(f.ButtonItem_Debug.Checked)
+        Try
+            f.Close()
+            Assert.True(Global.wws_batch.My.MySettings.Default.SettingDebugMode)
+            f = StartForm1()
+            Assert.True(f.ButtonItem_Debug.Checked)
+            Assert.Contains(Dialogs, Function(d) d.StartsWith("Start WWS_Batch: "))
+        Finally
+            If Not f.IsDisposed Then f.Close()
+            Global.wws_batch.My.MySettings.Default.SettingDebugMode = False
+        End Try
     End Sub
 
 End Class
