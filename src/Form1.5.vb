@@ -341,10 +341,10 @@ Partial Public Class Form1
                 ' Calculate the row height. If headers are set to
                 ' wrap, the header height could be greater than
                 ' the height of a single row.
-                nHeight =
+                nHeight = Math.Max(nHeight,
                     Convert.ToInt16(e.Graphics.MeasureString(
                     oColumn.HeaderText, oColumn.InheritedStyle.Font,
-                    CInt(slack)).Height + 11)
+                    CInt(slack)).Height + 11))
 
 
                 oColumnLefts.Add(nLeftMargin)
@@ -361,10 +361,10 @@ Partial Public Class Form1
 
             oRow = DruckQuelleDGV.Rows(nRowPos)
 
-            ' If the current row has printed past the
+            ' If the current row would print past the
             ' bottom margin of the page, stop printing 
             ' and request to print another page.
-            If nTopMargin + nHeight >= e.MarginBounds.Height + e.MarginBounds.Top Then
+            If nTopMargin + 2 * nHeight >= e.MarginBounds.Height + e.MarginBounds.Top Then
                 ' False marks a page that is not the last; nCount is the number of rows on it.
                 DrawFooter(e, nCount, False)
                 NewPage = True
@@ -455,6 +455,7 @@ Partial Public Class Form1
                     Dim oBitmap As New Bitmap(oButton.Width, oButton.Height)
                     oButton.DrawToBitmap(oBitmap, New Rectangle(0, 0, oBitmap.Width, oBitmap.Height))
                     e.Graphics.DrawImage(oBitmap, New Point(CInt(oColumnLefts(i)), nTopMargin))
+                    oBitmap.Dispose()
 
 
                 ElseIf oColumnTypes(i) Is GetType(DataGridViewCheckBoxColumn) Then
@@ -472,6 +473,8 @@ Partial Public Class Form1
                     ' 3).
                     oCheckbox.DrawToBitmap(oTempBitmap, New Rectangle(CInt((oTempBitmap.Width - oCheckbox.Width) / 2), CInt((oTempBitmap.Height - oCheckbox.Height) / 2), oCheckbox.Width, oCheckbox.Height))
                     e.Graphics.DrawImage(oTempBitmap, New Point(CInt(oColumnLefts(i)), nTopMargin))
+                    oTargetGraphics.Dispose()
+                    oTempBitmap.Dispose()
 
                 ElseIf oColumnTypes(i) Is GetType(DataGridViewComboBoxColumn) Then
 
@@ -482,6 +485,7 @@ Partial Public Class Form1
                     Dim oTempBitMap2 As New Bitmap(oComboBox.Width, oComboBox.Height)
                     oComboBox.DrawToBitmap(oTempBitMap2, New Rectangle(0, 0, oTempBitMap2.Width, oTempBitMap2.Height))
                     e.Graphics.DrawImage(oTempBitMap2, New Point(CInt(oColumnLefts(i)), nTopMargin))
+                    oTempBitMap2.Dispose()
 
                     ' Then, print the cell value in the text protion
                     ' of the combo box. Use the oStringFormatComboBox to
@@ -509,7 +513,7 @@ Partial Public Class Form1
 
 
             ' Increment the row position so the next row is printed.
-            nRowPos = Convert.ToInt16(nRowPos + 1)
+            nRowPos = nRowPos + 1
 
 
             nCount = nCount + 1

@@ -16,7 +16,7 @@ Partial Public Class Form1
             strPageNo = nPageNo.ToString() + " of " + System.Math.Ceiling(Me.DruckQuelleDGV.Rows.Count / RowsPerPage).ToString()
         End If
 
-        e.Graphics.DrawString(Me.DruckUserName, Me.DruckQuelleDGV.Font, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width - e.Graphics.MeasureString(strPageNo, Me.DruckQuelleDGV.Font, e.MarginBounds.Width).Width), e.MarginBounds.Top + e.MarginBounds.Height + 25)
+        e.Graphics.DrawString(Me.DruckUserName, Me.DruckQuelleDGV.Font, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width - e.Graphics.MeasureString(Me.DruckUserName, Me.DruckQuelleDGV.Font, e.MarginBounds.Width).Width), e.MarginBounds.Top + e.MarginBounds.Height + 25)
         ' The date and time are left-aligned, and the page number is centred 15 points lower, all
         ' below the bottom margin.
         e.Graphics.DrawString(Now.ToLongDateString + " " + Now.ToShortTimeString(), Me.DruckQuelleDGV.Font, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top + e.MarginBounds.Height + 25)
@@ -88,6 +88,7 @@ Partial Public Class Form1
         Dim frm As New Form_ArtShow
         frm.Text = ButtonItem2.Text
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub ButtonItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem3.Click
@@ -462,7 +463,7 @@ Partial Public Class Form1
         Try
             ' Append mode adds to the end of an existing file and creates it when missing, which
             ' is why the file dialog does not require an existing file.
-            myWriter = New StreamWriter(myFile, True)
+            myWriter = New StreamWriter(myFile, True, System.Text.Encoding.GetEncoding(1252))
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Return False
@@ -510,6 +511,7 @@ Partial Public Class Form1
             Me.TB_Menge.Focus()
         Catch ex As Exception
         End Try
+        frm.Dispose()
 
     End Sub
 

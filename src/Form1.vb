@@ -174,11 +174,11 @@ Partial Public Class Form1
     Dim oCheckbox As CheckBox
     Dim oComboBox As ComboBox
     ''' <summary>
-    ''' Int16 tops out at 32767; with Visual Basic's default overflow checking, a larger width or
-    ''' row position throws OverflowException instead of wrapping.
+    ''' Int16 tops out at 32767; with Visual Basic's default overflow checking, a larger width
+    ''' throws OverflowException instead of wrapping.
     ''' </summary>
     Dim nTotalWidth As Int16
-    Dim nRowPos As Int16
+    Dim nRowPos As Integer
     Dim NewPage As Boolean
     ''' <summary>
     ''' The page counter starts at 0 and has the same 32767 limit.

@@ -139,7 +139,7 @@ Public Class Form2
         Dim SW As System.IO.StreamWriter
 
         Try
-            SW = New System.IO.StreamWriter(myFile, True)
+            SW = New System.IO.StreamWriter(myFile, True, System.Text.Encoding.GetEncoding(1252))
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Return False
@@ -190,7 +190,7 @@ Public Class Form2
             StrLesen = New System.IO.StreamReader(myFile, System.Text.Encoding.GetEncoding(1252))
         Catch ex As Exception
             MessageBox.Show("Error: " & ex.Message)
-            Return 0
+            Return -1
         End Try
 
         i = 0
@@ -256,6 +256,7 @@ Public Class Form2
 
         Catch excp As Exception
         End Try
+        ASForm.Dispose()
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

@@ -15,7 +15,7 @@ Public Class Form_ArtShow
         Dim sr As System.IO.StreamReader
         Dim filename As String
         Dim Art_Slize_t1() As String
-        Dim row_all As Short
+        Dim row_all As Integer
         Dim DT As DataTable
         Dim RowCount As Integer
         Dim columncount As Short = 10

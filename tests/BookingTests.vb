@@ -48,6 +48,19 @@ Public Class BookingTests
     End Sub
 
     <Fact>
+    Public Sub ReloadingTheBookingFileKeepsUmlautsAsBooked()
+        Dim f As Form1 = StartWithArticles()
+        f.BT_Abgang.PerformClick()
+        f.TB_User.Text = "Jürgen"
+        TypeArticle(f, "4712")
+        f.TB_Menge.Text = "5"
+        f.BT_OK.PerformClick()
+        f.ButtonItem4.PerformClick()
+
+        Assert.Equal("Jürgen", f.DataGridViewX1.Rows(0).Cells("XUserDataGridViewTextBoxColumn").Value)
+    End Sub
+
+    <Fact>
     Public Sub SaveWithoutArticleNumberOrQuantityBooksNothing()
         Dim f As Form1 = StartWithArticles()
         f.BT_Abgang.PerformClick()

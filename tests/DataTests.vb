@@ -73,6 +73,20 @@ Public Class DataTests
     End Sub
 
     <Fact>
+    Public Sub ShowArticleTableListsAnArticleFileOfMoreThan32767Lines()
+        Dim f As Form1 = StartForm1()
+        f.TextBoxX_ArtFile.Text = WriteFile("art.txt", Enumerable.Range(1, 32768).Select(Function(i) i & ";Part").ToArray())
+        Dim rows As Integer = -1
+        OnDialog = Function(dlg)
+                       rows = CType(dlg, Form_ArtShow).DataGridViewX1.Rows.Count
+                       Return DialogResult.Cancel
+                   End Function
+        f.ButtonItem2.PerformClick()
+
+        Assert.Equal(32768, rows)
+    End Sub
+
+    <Fact>
     Public Sub ShowArticleTableWithAMissingFileShowsTheNotice()
         Dim f As Form1 = StartForm1()
         f.TextBoxX_ArtFile.Text = IO.Path.Combine(Dir, "missing.txt")

@@ -22,14 +22,16 @@ Public Class PrintTests
             e = New PrintPageEventArgs(page, New Rectangle(50, 50, 1000, 300), New Rectangle(0, 0, 1100, 400), Nothing)
             Raise(f.PrintDocument1, "OnPrintPage", e)
             rowsPerPage.Add(Field(f, "nRowPos") - before)
-        Loop While e.HasMorePages AndAlso rowsPerPage.Count < 100
+        Loop While e.HasMorePages AndAlso rowsPerPage.Count < 3000
         Return rowsPerPage
     End Function
 
-    <Fact>
-    Public Sub EveryRowIsPrintedOnceAndEachJobStartsAtRowZeroAndPageOne()
+    <Theory>
+    <InlineData(40)>
+    <InlineData(32768)>
+    Public Sub EveryRowIsPrintedOnceAndEachJobStartsAtRowZeroAndPageOne(ByVal rows As Integer)
         Dim f As Form1 = StartForm1()
-        f.TextBoxX_BuchFile.Text = WriteFile("buchung.xls", Enumerable.Range(1, 40).Select(Function(i) "Dispatch;anna;01.02.2026;08:00:00;" & i & ";A-01;1;").ToArray())
+        f.TextBoxX_BuchFile.Text = WriteFile("buchung.xls", Enumerable.Range(1, rows).Select(Function(i) "Dispatch;anna;01.02.2026;08:00:00;" & i & ";A-01;1;").ToArray())
         f.ButtonItem4.PerformClick()
         Form1.DruckQuelleDGV = f.DataGridViewX1
         Form1.DruckHeader = "WWS_Batch"
@@ -37,7 +39,7 @@ Public Class PrintTests
         Using sheet As New Bitmap(1100, 400), page As Graphics = Graphics.FromImage(sheet)
             Dim first As List(Of Integer) = PrintJob(f, page)
             Assert.True(first.Count > 1)
-            Assert.Equal(40, first.Sum())
+            Assert.Equal(rows, first.Sum())
             Assert.DoesNotContain(0, first)
             Assert.True(first.Take(first.Count - 1).All(Function(n) n = first(0)))
             Assert.Equal(first.Count, Field(f, "nPageNo"))
