@@ -331,12 +331,12 @@ Partial Public Class Form1
 
             For Each oColumn In DruckQuelleDGV.Columns
 
-                ' percent works out to the column's own width, so each printed width is the
+                ' nScreenWidth works out to the column's own width, so each printed width is the
                 ' on-screen width scaled to the page. For example, widths 100, 200 and 100 (total
                 ' 400) on a 700 wide margin print as 175, 350 and 175.
-                Dim percent As Double = oColumn.Width / nTotalWidth * nTotalWidth
-                Dim slack As Int16 =
-                 CInt(Math.Floor(percent * (e.MarginBounds.Width / nTotalWidth)))
+                Dim nScreenWidth As Double = oColumn.Width / nTotalWidth * nTotalWidth
+                Dim nPrintWidth As Int16 =
+                 CInt(Math.Floor(nScreenWidth * (e.MarginBounds.Width / nTotalWidth)))
 
                 ' Calculate the row height. If headers are set to
                 ' wrap, the header height could be greater than
@@ -344,14 +344,14 @@ Partial Public Class Form1
                 nHeight = Math.Max(nHeight,
                     Convert.ToInt16(e.Graphics.MeasureString(
                     oColumn.HeaderText, oColumn.InheritedStyle.Font,
-                    CInt(slack)).Height + 11))
+                    nPrintWidth).Height + 11))
 
 
                 oColumnLefts.Add(nLeftMargin)
-                oColumnWidths.Add(slack)
+                oColumnWidths.Add(nPrintWidth)
                 oColumnTypes.Add(oColumn.GetType())
 
-                nLeftMargin = CInt(nLeftMargin + slack)
+                nLeftMargin = nLeftMargin + nPrintWidth
             Next
 
         End If
@@ -438,7 +438,7 @@ Partial Public Class Form1
                     ' DataGridViewLinkCell cell, print the cell value. Use 
                     ' the cell InhertedStyle to define the 
                     ' font and brushes used to draw the text.
-                    sOutput = CType(oCell.InheritedStyle.Format, String)
+                    sOutput = oCell.InheritedStyle.Format
                     sOutput = String.Format("{0:" & sOutput & "}", oCell.Value)
                     e.Graphics.DrawString(sOutput,
                     oCell.InheritedStyle.Font,
@@ -466,7 +466,7 @@ Partial Public Class Form1
                     ' into the DataGridView check box column.
                     oCheckbox.Size = New Size(14, 14)
                     oCheckbox.Checked = CBool(oCell.Value)
-                    Dim oTempBitmap As New Bitmap(CInt(oColumnWidths(i)), CInt(nHeight))
+                    Dim oTempBitmap As New Bitmap(CInt(oColumnWidths(i)), nHeight)
                     Dim oTargetGraphics As Graphics = Graphics.FromImage(oTempBitmap)
                     oTargetGraphics.FillRectangle(Brushes.White, New Rectangle(0, 0, oTempBitmap.Width, oTempBitmap.Height))
                     ' The 14x14 box is centred in the cell. In a 100x20 cell it is drawn at (43,
