@@ -80,7 +80,7 @@ Module AE_Secure
 
     End Function
 
-    Public Sub SetDataSet(ByVal file__1 As String, ByVal ds As DataSet, ByVal key As String)
+    Public Sub SetDataSet(ByVal fileName As String, ByVal ds As DataSet, ByVal key As String)
 
 
         Dim rc As System.Security.Cryptography.Rijndael = System.Security.Cryptography.Rijndael.Create()
@@ -89,9 +89,9 @@ Module AE_Secure
         rc.Key = System.Text.Encoding.ASCII.GetBytes(key.PadRight(16, "x"))
         rc.Padding = Security.Cryptography.PaddingMode.Zeros
 
-        System.IO.File.Delete(file__1)
+        System.IO.File.Delete(fileName)
 
-        Using fs As FileStream = New FileStream(file__1, FileMode.OpenOrCreate)
+        Using fs As FileStream = New FileStream(fileName, FileMode.OpenOrCreate)
 
             Using crypt As Security.Cryptography.CryptoStream = New Security.Cryptography.CryptoStream(fs, rc.CreateEncryptor(), System.Security.Cryptography.CryptoStreamMode.Write)
 
