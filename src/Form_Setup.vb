@@ -6,7 +6,7 @@ Imports DevComponents.DotNetBar
 ''' </summary>
 Public Class Form_Setup
 
-    Private Sub Form_BDEDataSetup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form_Setup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' These texts replace the designer's placeholder captions at load.
         LabelX_Note1.Text = "Please restart software after changing values."   'ML
@@ -36,7 +36,7 @@ Public Class Form_Setup
     ''' Filled in Shown, not Load, so every opening shows Form1's current values. Closing the dialog
     ''' any other way leaves Form1 unchanged, and this dialog saves nothing.
     ''' </summary>
-    Private Sub Form_BDEDataSetup_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub Form_Setup_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         TextBox_User.Text = Form1.TB_User.Text
         CheckBoxX_ChangeUser.Checked = Form1.TB_User.ReadOnly
         CheckBoxX_FreeArtNr.Checked = Form1._FreeArtNo
@@ -57,7 +57,7 @@ Public Class Form_Setup
         TextBoxSqlVG01.Text = Form1.SQLFieldname_VG01
     End Sub
 
-    Private Sub Form_BDEDataSetup_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub Form_Setup_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
     End Sub
 
     Private Sub ButtonX_Exit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonX_Exit.Click
