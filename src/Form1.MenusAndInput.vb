@@ -190,13 +190,13 @@ Partial Public Class Form1
 
     Private Sub RadioButton_DE_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_DE.CheckedChanged
         If Me.RadioButton_DE.Checked Then
-            ' Index 0 holds the German caption and index 1 the US caption. Each combo box needs at
-            ' least two items, or this throws.
-            Me.ComboBox_Abgang.Text = Me.ComboBox_Abgang.Items.Item(0)
-            Me.ComboBox_Zugang.Text = Me.ComboBox_Zugang.Items.Item(0)
-            Me.ComboBox_Inventur.Text = Me.ComboBox_Inventur.Items.Item(0)
-            Me.ComboBox_Umlagerung.Text = Me.ComboBox_Umlagerung.Items.Item(0)
-            Me.ComboBox_Order.Text = Me.ComboBox_Order.Items.Item(0)
+            ' Index t_DEUTSCH holds the German caption and t_ENGLISH the US caption. Each combo box
+            ' needs at least two items, or this throws.
+            Me.ComboBox_Abgang.Text = Me.ComboBox_Abgang.Items.Item(Class1.t_DEUTSCH)
+            Me.ComboBox_Zugang.Text = Me.ComboBox_Zugang.Items.Item(Class1.t_DEUTSCH)
+            Me.ComboBox_Inventur.Text = Me.ComboBox_Inventur.Items.Item(Class1.t_DEUTSCH)
+            Me.ComboBox_Umlagerung.Text = Me.ComboBox_Umlagerung.Items.Item(Class1.t_DEUTSCH)
+            Me.ComboBox_Order.Text = Me.ComboBox_Order.Items.Item(Class1.t_DEUTSCH)
             ' Setting button captions raises BT_Buchung_TextChanged, which enables or disables
             ' each button.
             ActualizeButtons()
@@ -205,11 +205,11 @@ Partial Public Class Form1
 
     Private Sub RadioButton_US_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_US.CheckedChanged
         If Me.RadioButton_US.Checked Then
-            Me.ComboBox_Abgang.Text = Me.ComboBox_Abgang.Items.Item(1)
-            Me.ComboBox_Zugang.Text = Me.ComboBox_Zugang.Items.Item(1)
-            Me.ComboBox_Inventur.Text = Me.ComboBox_Inventur.Items.Item(1)
-            Me.ComboBox_Umlagerung.Text = Me.ComboBox_Umlagerung.Items.Item(1)
-            Me.ComboBox_Order.Text = Me.ComboBox_Order.Items.Item(1)
+            Me.ComboBox_Abgang.Text = Me.ComboBox_Abgang.Items.Item(Class1.t_ENGLISH)
+            Me.ComboBox_Zugang.Text = Me.ComboBox_Zugang.Items.Item(Class1.t_ENGLISH)
+            Me.ComboBox_Inventur.Text = Me.ComboBox_Inventur.Items.Item(Class1.t_ENGLISH)
+            Me.ComboBox_Umlagerung.Text = Me.ComboBox_Umlagerung.Items.Item(Class1.t_ENGLISH)
+            Me.ComboBox_Order.Text = Me.ComboBox_Order.Items.Item(Class1.t_ENGLISH)
             ActualizeButtons()
         End If
     End Sub
