@@ -251,7 +251,7 @@ Partial Public Class Form1
             Dim myResult As Integer
             ' The bound is an upper index, so t_ArtFileFieldLen = 3 gives four elements (0 to 3).
             ' ArtikelSuch and ShowArtValues2Lcd use indices 0 to 3, so it must be at least 3.
-            Dim FoundArt() As String = New String(CInt(Form1.t_ArtFileFieldLen)) {}
+            Dim FoundArt(Form1.t_ArtFileFieldLen) As String
 
             myResult = ArtikelSuch(TextBoxX_ArtFile.Text, TB_ANr.Text, FoundArt)
 
@@ -320,20 +320,18 @@ Partial Public Class Form1
     ''' is found. SFound must have at least four elements.
     ''' </summary>
     Public Function ArtikelSuch(ByVal FileSRC As String, ByVal sArtNr As String, ByVal SFound() As String) As Integer
-        Dim sReadOrg, sRead, s_Item As String
+        Dim sRead, s_Item As String
         Dim res() As String
         Dim myReader As StreamReader
         Dim iLoop As Integer
 
-        sReadOrg = FileSRC
-
-        If (Not IO.File.Exists(sReadOrg)) Then
+        If (Not IO.File.Exists(FileSRC)) Then
             MessageBox.Show("File does not exist!")
             Return -1
         End If
 
         Try
-            myReader = New StreamReader(sReadOrg, System.Text.Encoding.GetEncoding(1252))
+            myReader = New StreamReader(FileSRC, System.Text.Encoding.GetEncoding(1252))
         Catch ex As Exception
             MessageBox.Show("Error: " + ex.Message)
             Return -1
@@ -498,7 +496,7 @@ Partial Public Class Form1
         frm.ShowDialog()
 
         Try
-            Dim FoundArt() As String = New String(CInt(Form1.t_ArtFileFieldLen)) {}
+            Dim FoundArt(Form1.t_ArtFileFieldLen) As String
             Dim ART_NR As String
             ' CurrentRow is Nothing when no row was selected. The empty catch then leaves the
             ' input fields unchanged.

@@ -177,17 +177,14 @@ Public Class Form2
         Dim StrSpalte() As String
         Dim i As Integer
         Dim Suchfeld As String
-        Dim myFile As String
 
-        myFile = FileSRC
-
-        If Not (System.IO.File.Exists(myFile)) Then
+        If Not (System.IO.File.Exists(FileSRC)) Then
             MessageBox.Show("File does not exist!")
             Return -1
         End If
 
         Try
-            StrLesen = New System.IO.StreamReader(myFile, System.Text.Encoding.GetEncoding(1252))
+            StrLesen = New System.IO.StreamReader(FileSRC, System.Text.Encoding.GetEncoding(1252))
         Catch ex As Exception
             MessageBox.Show("Error: " & ex.Message)
             Return -1
