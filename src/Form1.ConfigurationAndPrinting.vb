@@ -86,7 +86,7 @@ Partial Public Class Form1
 
                     Case "FreeArtNoAllowed"
                         Try
-                            ' Stays False when the key is absent or its value does not parse.
+                            ' Keeps its value when the key is absent or its value does not parse.
                             _FreeArtNo = Boolean.Parse(Wert.Trim(" "))
                         Catch ex As Exception
 

@@ -594,7 +594,7 @@ Partial Public Class Form1
         Select Case e.KeyChar
             Case ControlChars.Cr
                 Me.BT_OK.Focus()
-            ' vbESC is a shared field that holds ChrW(0) unless it is set elsewhere.
+            ' vbESC holds Chr(27), the Esc key.
             Case vbESC
                 Me.TB_ANr.Focus()
 
